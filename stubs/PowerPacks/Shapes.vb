@@ -5,6 +5,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
     Public MustInherit Class Shape
         Public Property Name As String
         Friend MustOverride Sub Draw(ByVal g As Graphics)
+        Friend MustOverride Sub Scale(ByVal factor As SizeF)
     End Class
 
     Public Class LineShape
@@ -20,16 +21,37 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 g.DrawLine(pen, X1, Y1, X2, Y2)
             End Using
         End Sub
+
+        Friend Overrides Sub Scale(ByVal factor As SizeF)
+            X1 = CInt(X1 * factor.Width)
+            X2 = CInt(X2 * factor.Width)
+            Y1 = CInt(Y1 * factor.Height)
+            Y2 = CInt(Y2 * factor.Height)
+        End Sub
     End Class
 
     Public Class ShapeContainer
         Inherits Control
         Public ReadOnly Property Shapes As New List(Of Shape)
 
+        ' Transparent, so that the controls and the frame behind it show.
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            BackColor = Color.Transparent
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             For Each item As Shape In Shapes
                 item.Draw(e.Graphics)
+            Next
+        End Sub
+
+        ' The shapes move with the controls when the form scales to its font.
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each item As Shape In Shapes
+                item.Scale(factor)
             Next
         End Sub
     End Class
