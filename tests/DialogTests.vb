@@ -49,6 +49,8 @@ Public Class DialogTests
                                Assert.Equal({"Gyro Gain", "Gyro", "Gain, 0 to 255", "200"}, {d.Text, d.Frame1.Text, d.Label2.Text, d.Text1.Text})
                                Assert.Equal(200, d.HScroll1.Value)
                                Assert.False(d.Label1.Visible)
+                               d.Default_Button.PerformClick()
+                               Assert.Equal({"128", "True"}, {d.Text1.Text, CStr(d.Label1.Visible)})
                                Drag(d.HScroll1, 17)
                                Assert.Equal("17", d.Text1.Text)
                                Assert.True(d.Label1.Visible)
@@ -85,8 +87,10 @@ Public Class DialogTests
                                Assert.Equal({"Normal", "Sport", "Hover"}, d.List1.Items.Cast(Of String)())
                                Assert.Equal(2, d.List1.SelectedIndex)
                                Assert.False(d.Label1.Visible)
-                               d.List1.SelectedIndex = 1
+                               d.Default_Button.PerformClick()
+                               Assert.Equal(0, d.List1.SelectedIndex)
                                Assert.True(d.Label1.Visible)
+                               d.List1.SelectedIndex = 1
                                d.Write_Button.PerformClick()
                                Assert.False(d.Label1.Visible)
                            End Sub)
@@ -96,10 +100,14 @@ Public Class DialogTests
 
     <Fact>
     Public Sub DD1_takes_a_typed_number()
-        Using StartProgram((263, 10))
+        Using StartProgram((263, 25))
             OpenSetting(6, Sub(f)
                                Dim d = CType(f, DD1)
-                               Assert.Equal({"Failsafe Delay", "Failsafe", "Delay in tenths of a second, 0 to 50", "10"}, {d.Text, d.Frame1.Text, d.Label2.Text, d.Text1.Text})
+                               Assert.Equal({"Failsafe Delay", "Failsafe", "Delay in tenths of a second, 0 to 50", "25"}, {d.Text, d.Frame1.Text, d.Label2.Text, d.Text1.Text})
+                               Assert.False(d.Label1.Visible)
+                               d.Default_Button.PerformClick()
+                               Assert.Equal("10", d.Text1.Text)
+                               d.Write_Button.PerformClick()
                                Assert.False(d.Label1.Visible)
                                d.Text1.Text = "42"
                                Assert.True(d.Label1.Visible)
