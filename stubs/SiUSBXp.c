@@ -47,6 +47,11 @@ static unsigned char reply[PACKET_SIZE];
 static int32_t reply_length;
 static int device_open;
 
+static int is_open(uint32_t handle)
+{
+    return device_open && handle == HANDLE;
+}
+
 static const char *app_id(void)
 {
     const char *id = getenv("SIUSBXP_APP_ID");
@@ -106,7 +111,7 @@ int32_t SI_Open(uint32_t device, uint32_t *handle)
 
 int32_t SI_Close(uint32_t handle)
 {
-    if (!device_open || handle != HANDLE)
+    if (!is_open(handle))
         return SI_INVALID_HANDLE;
     device_open = 0;
     return SI_SUCCESS;
@@ -115,7 +120,7 @@ int32_t SI_Close(uint32_t handle)
 int16_t SI_FlushBuffers(int32_t handle, unsigned char flush_tx, unsigned char flush_rx)
 {
     (void)flush_tx;
-    if (!device_open || handle != HANDLE)
+    if (!is_open(handle))
         return SI_INVALID_HANDLE;
     if (flush_rx)
         reply_length = 0;
@@ -130,7 +135,7 @@ int32_t SI_Write(uint32_t handle, unsigned char *buffer, int32_t length, int32_t
     size_t id_length;
     (void)overlapped;
     *written = 0;
-    if (!device_open || handle != HANDLE)
+    if (!is_open(handle))
         return SI_INVALID_HANDLE;
     if (length != PACKET_SIZE)
         return SI_INVALID_REQUEST_LENGTH;
@@ -173,7 +178,7 @@ int32_t SI_Write(uint32_t handle, unsigned char *buffer, int32_t length, int32_t
 
 int32_t SI_CheckRXQueue(uint32_t handle, uint32_t *bytes_in_queue, uint32_t *queue_status)
 {
-    if (!device_open || handle != HANDLE)
+    if (!is_open(handle))
         return SI_INVALID_HANDLE;
     *bytes_in_queue = (uint32_t)reply_length;
     *queue_status = reply_length > 0 ? SI_RX_QUEUE_READY : SI_RX_QUEUE_EMPTY;
@@ -185,7 +190,7 @@ int32_t SI_Read(uint32_t handle, unsigned char *buffer, int32_t length, int32_t 
     int32_t count = length < reply_length ? length : reply_length;
     (void)overlapped;
     *bytes_read = 0;
-    if (!device_open || handle != HANDLE)
+    if (!is_open(handle))
         return SI_INVALID_HANDLE;
     if (count <= 0)
         return SI_READ_TIMED_OUT;
