@@ -7,7 +7,7 @@ Module Utility
         Dim index As Short
         Dim result As String = ""
         index = 0
-        Do While (index < 256) And (Str_Renamed(index) <> 0)
+        Do While (index < 256) AndAlso (Str_Renamed(index) <> 0)
             result = result & Chr(Str_Renamed(index))
             index = index + 1
         Loop

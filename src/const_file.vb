@@ -42,7 +42,7 @@ Module const_file
         Loop
         FileClose(2)
         s_index = 1
-        Do Until endoffile = True
+        Do Until endoffile = True Or s_index > Len(a)
             r = get_line()
             ' A keyword must be the whole line; its value is on the next line.
             If Mid(s_line, 1, s_length) = "APPLICATION" Then
@@ -88,7 +88,7 @@ file_not_found:
     ''' <summary>
     ''' Reads the line at s_index into s_line and s_length, moves s_index past its CR and returns
     ''' the line's start. Example: buffer "AB"+CR+"C"+CR with s_index 1 gives s_line "AB", s_length
-    ''' 2, s_index 4, result 1. Every line must end in CR, as load_const_file builds it.
+    ''' 2, s_index 4, result 1. Past the buffer's end it gives an empty line.
     ''' </summary>
     Function get_line() As Short
         Dim c As Short
@@ -97,7 +97,7 @@ file_not_found:
         c = s_index
         l = s_index
 
-        Do Until Mid(a, l, 1) = Chr(13)
+        Do Until l > Len(a) OrElse Mid(a, l, 1) = Chr(13)
             l = l + 1
         Loop
 

@@ -29,6 +29,22 @@ Public Class StartUpTests
     End Sub
 
     <Fact>
+    Public Sub Definition_file_without_END_line_loads_to_its_last_line()
+        Dim folder = Path.Combine(Path.GetDirectoryName(GetType(MDIFormMain).Assembly.Location), "AB")
+        Dim lines = File.ReadAllLines(Path.Combine(folder, "AB123.def"))
+        For Each content In {lines.Take(lines.Length - 1), lines.Take(lines.Length - 14), lines.Take(0)}
+            File.WriteAllLines(Path.Combine(folder, "AB124.def"), content)
+            ConnectUnit()
+            Environment.SetEnvironmentVariable("SIUSBXP_APP_ID", "AB124")
+            Using main As New MDIFormMain()
+                Assert.Empty(WhileModal(Sub() main.Show()))
+                Assert.True(main.mnuModifySettings.Enabled)
+                Assert.Equal(If(content.Any(), 7, 0), const_function_count)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub RT_Monitor_shows_the_unit_pulse_widths_clamped_to_900_to_2100()
         Using main = StartProgram()
             ' Inputs A E R P 5 X, then front Ep A E P, then rear Ep A E P.
