@@ -75,14 +75,14 @@ Partial Friend Class D8SL1
 
         Label1.Visible = True
 
-        Dim old_data As Byte
+        Dim magnitude As Byte
         If newScrollValue < 0 Then
             neg_flag = True
-            old_data = Math.Abs(newScrollValue)
+            magnitude = Math.Abs(newScrollValue)
         Else
-            old_data = newScrollValue
+            magnitude = newScrollValue
         End If
-        D8SL1_data = old_data
+        D8SL1_data = magnitude
         If neg_flag = True Then
             ' Set the sign bit after the magnitude, matching the decoding in display_input_data.
             D8SL1_data = D8SL1_data Or &H80S
@@ -92,19 +92,19 @@ Partial Friend Class D8SL1
 
     End Sub
 
-    Private Sub HScroll1_Scroll_Renamed(ByVal newScrollValue As Integer)
+    Private Sub HScroll1_Scroll(ByVal newScrollValue As Integer)
         Dim neg_flag As Boolean = False
 
         Label1.Visible = True
 
-        Dim old_data As Byte
+        Dim magnitude As Byte
         If newScrollValue < 0 Then
             neg_flag = True
-            old_data = Math.Abs(newScrollValue)
+            magnitude = Math.Abs(newScrollValue)
         Else
-            old_data = newScrollValue
+            magnitude = newScrollValue
         End If
-        D8SL1_data = old_data
+        D8SL1_data = magnitude
         If neg_flag = True Then
             D8SL1_data = D8SL1_data Or &H80S
         End If
@@ -168,7 +168,7 @@ Partial Friend Class D8SL1
 
         Select Case eventArgs.Type
             Case System.Windows.Forms.ScrollEventType.ThumbTrack
-                HScroll1_Scroll_Renamed(eventArgs.NewValue)
+                HScroll1_Scroll(eventArgs.NewValue)
             Case System.Windows.Forms.ScrollEventType.EndScroll
                 HScroll1_Change(eventArgs.NewValue)
         End Select
