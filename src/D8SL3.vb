@@ -196,36 +196,36 @@ Friend Class D8SL3
 	
 	Public Sub display_input_data()
 		Dim temp_value1, temp_value2 As Short
-        Dim value_too_small1, value_too_small2 As Boolean
-		Dim min_case1, min_case2 As Boolean
+        Dim negative_value1, negative_value2 As Boolean
+		Dim out_of_range1, out_of_range2 As Boolean
 		Dim temp_data1, temp_data2 As Byte
 		
-		min_case1 = False
-		min_case2 = False
+		out_of_range1 = False
+		out_of_range2 = False
 		
-        value_too_small1 = False
+        negative_value1 = False
 		
 		temp_data1 = D8SL3_data1
 		' Device bytes are sign-magnitude: bit 7 is the sign and the low 7 bits are the size, so
 		' &H85 decodes to -5.
 		If (temp_data1 And &H80s) = &H80s Then
-			value_too_small1 = True
+			negative_value1 = True
 			temp_data1 = D8SL3_data1 And &H7Fs
 		End If
 		temp_value1 = temp_data1
-		If (value_too_small1) Then
+		If (negative_value1) Then
 			temp_value1 = temp_value1 * -1
 		End If
 
-        value_too_small2 = False
+        negative_value2 = False
 
         temp_data2 = D8SL3_data2
         If (temp_data2 And &H80s) = &H80s Then
-            value_too_small2 = True
+            negative_value2 = True
             temp_data2 = D8SL3_data2 And &H7Fs
         End If
         temp_value2 = temp_data2
-        If (value_too_small2) Then
+        If (negative_value2) Then
             temp_value2 = temp_value2 * -1
         End If
 		
@@ -237,44 +237,44 @@ Friend Class D8SL3
             ' byte with the sign bit set.
             If temp_value1 >= 0 Then D8SL3_data1 = CByte(temp_value1)
         Else
-            min_case1 = True
+            out_of_range1 = True
         End If
 
         If (temp_value2 <= (HScroll2.Maximum - HScroll2.LargeChange + 1)) And (temp_value2 >= HScroll2.Minimum) Then
             HScroll2.Value = temp_value2
             If temp_value2 >= 0 Then D8SL3_data2 = CByte(temp_value2)
         Else
-            min_case2 = True
+            out_of_range2 = True
         End If
 
-        If min_case1 Or min_case2 Then
+        If out_of_range1 Or out_of_range2 Then
             MsgBox("Setting value out of range - Setting to default value.  Settings may need to be loaded!")
             D8SL3_data1 = default_data1
             D8SL3_data2 = default_data2
 
-            value_too_small1 = False
+            negative_value1 = False
 
             temp_data1 = D8SL3_data1
             If (temp_data1 And &H80s) = &H80s Then
-                value_too_small1 = True
+                negative_value1 = True
                 temp_data1 = D8SL3_data1 And &H7Fs
             End If
             temp_value1 = temp_data1
-            If (value_too_small1) Then
+            If (negative_value1) Then
                 temp_value1 = temp_value1 * -1
             End If
             ' The defaults must lie inside the slider limits, or setting Value throws
             ' ArgumentOutOfRangeException.
             HScroll1.Value = temp_value1
-            value_too_small2 = False
+            negative_value2 = False
 
             temp_data2 = D8SL3_data2
             If (temp_data2 And &H80s) = &H80s Then
-                value_too_small2 = True
+                negative_value2 = True
                 temp_data2 = D8SL3_data2 And &H7Fs
             End If
             temp_value2 = temp_data2
-            If (value_too_small2) Then
+            If (negative_value2) Then
                 temp_value2 = temp_value2 * -1
             End If
 
@@ -289,28 +289,22 @@ Friend Class D8SL3
 	
 	
 	Private Sub HScroll1_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles HScroll1.Scroll
-		Dim NewScrollValue As Integer
-		Dim ScrollEventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-		NewScrollValue = eventArgs.NewValue
 		' Only ThumbTrack and EndScroll are handled. Arrow and page clicks are picked up by the
 		' EndScroll that follows them.
-		Select Case ScrollEventType
+		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.ThumbTrack
-				HScroll1_Scroll(NewScrollValue)
+				HScroll1_Scroll(eventArgs.NewValue)
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				HScroll1_Change(NewScrollValue)
+				HScroll1_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 	
 	Private Sub HScroll2_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles HScroll2.Scroll
-		Dim NewScrollValue As Integer
-		Dim ScrollEventType As System.Windows.Forms.ScrollEventType = eventArgs.Type
-		NewScrollValue = eventArgs.NewValue
-		Select Case ScrollEventType
+		Select Case eventArgs.Type
 			Case System.Windows.Forms.ScrollEventType.ThumbTrack
-				HScroll2_Scroll(NewScrollValue)
+				HScroll2_Scroll(eventArgs.NewValue)
 			Case System.Windows.Forms.ScrollEventType.EndScroll
-				HScroll2_Change(NewScrollValue)
+				HScroll2_Change(eventArgs.NewValue)
 		End Select
 	End Sub
 End Class
