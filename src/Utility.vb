@@ -3,12 +3,12 @@ Module Utility
     ''' <summary>
     ''' Stops at the first zero element or after 256 elements, whichever comes first.
     ''' </summary>
-    Function ConvertToVBString(ByRef Str_Renamed) As Object
+    Function ConvertToVBString(ByRef c_string) As Object
         Dim index As Short
         Dim result As String = ""
         index = 0
-        Do While (index < 256) AndAlso (Str_Renamed(index) <> 0)
-            result = result & Chr(Str_Renamed(index))
+        Do While (index < 256) AndAlso (c_string(index) <> 0)
+            result = result & Chr(c_string(index))
             index = index + 1
         Loop
         Return result
@@ -43,8 +43,7 @@ Module Utility
         Else
             upper_char = upper_char + 48
         End If
-        Dim result As String = Chr(upper_char) & Chr(lower_char)
-        Return result
+        Return Chr(upper_char) & Chr(lower_char)
     End Function
     ''' <summary>
     ''' Only 0 to 32767 work, because a negative value gives negative parts that cannot convert to
@@ -55,8 +54,7 @@ Module Utility
         Dim temp_byte_upper As Byte
         temp_byte_lower = (data_in Mod 256)
         temp_byte_upper = (data_in \ 256)
-        Dim result As String = bin_to_hex2(temp_byte_upper) & bin_to_hex2(temp_byte_lower)
-        Return result
+        Return bin_to_hex2(temp_byte_upper) & bin_to_hex2(temp_byte_lower)
     End Function
 
     ''' <summary>
