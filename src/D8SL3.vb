@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 Friend Class D8SL3
 	Inherits System.Windows.Forms.Form
 	' Implements the "D8SL3" Dialog.

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 Module modUSBTest
 #Region "SiUsbXp DLL"
 
@@ -87,8 +86,8 @@ Module modUSBTest
         ' Both queues are cleared first so that stale bytes from an earlier exchange are not taken
         ' as this command's reply.
         SI_FlushBuffers(hUSBDevice, 1, 1)
-        Status = SI_Write(hUSBDevice, TxBuf(0), 24, NumBytes, 0)
-        If ((NumBytes <> 24) Or (Status <> F32x_SUCCESS)) Then
+        Status = SI_Write(hUSBDevice, TxBuf(0), IOBufSize, NumBytes, 0)
+        If ((NumBytes <> IOBufSize) Or (Status <> F32x_SUCCESS)) Then
             MsgBox("Error writing to USB.  Application is exiting. Reset hardware and try again.")
             End
         End If
@@ -97,12 +96,12 @@ Module modUSBTest
         NumBytesRead = 0
         ' Polls until 24 bytes are queued or the queue check fails. There is no time limit, so a
         ' unit that never answers keeps this loop spinning.
-        Do While ((Status = F32x_SUCCESS) And (NumBytesRead < 24))
+        Do While ((Status = F32x_SUCCESS) And (NumBytesRead < IOBufSize))
             Status = SI_CheckRXQueue(hUSBDevice, NumBytesRead, QueueStatus)
         Loop
         ' Get the packet containing the device information
-        Status = SI_Read(hUSBDevice, RxBuf(0), 24, NumBytes, 0)
-        If ((NumBytes <> 24) Or (Status <> F32x_SUCCESS)) Then
+        Status = SI_Read(hUSBDevice, RxBuf(0), IOBufSize, NumBytes, 0)
+        If ((NumBytes <> IOBufSize) Or (Status <> F32x_SUCCESS)) Then
             MsgBox("Error reading from USB. Application is exiting. Reset hardware and try again.")
             End
         End If
@@ -124,14 +123,12 @@ Module modUSBTest
     ''' Sends the packet without reading a reply and without advancing SeqNum, so no reply is
     ''' matched against it.
     ''' </summary>
-    Public Sub Send_BL_Command_BO_WAIT()
+    Public Sub Send_BL_Command_NO_WAIT()
 
         Dim NumBytes As Int32
-        Dim NumBytesRead As Int32
         NumBytes = 0
-        NumBytesRead = 0
         SI_FlushBuffers(hUSBDevice, 1, 1)
-        Status = SI_Write(hUSBDevice, TxBuf(0), 24, NumBytes, 0)
+        Status = SI_Write(hUSBDevice, TxBuf(0), IOBufSize, NumBytes, 0)
     End Sub
     ''' <summary>
     ''' Packet layout is sequence number, command letter, address high byte, address low byte, data.
