@@ -21,9 +21,8 @@ Module const_file
 
     Sub load_const_file()
         Dim endoffile As Boolean
-        Dim fileref, b As String
+        Dim fileref As String
         Dim r As Short
-        b = Chr(13)
         endoffile = False
         const_function_count = 0
         const_file_loaded_flag = True
@@ -38,7 +37,7 @@ Module const_file
                 Exit Do
             End If
             s_line = LineInput(2)
-            a = a & s_line & b
+            a = a & s_line & vbCr
         Loop
         FileClose(2)
         s_index = 1
@@ -97,7 +96,7 @@ file_not_found:
         c = s_index
         l = s_index
 
-        Do Until l > Len(a) OrElse Mid(a, l, 1) = Chr(13)
+        Do Until l > Len(a) OrElse Mid(a, l, 1) = vbCr
             l = l + 1
         Loop
 
@@ -112,51 +111,44 @@ file_not_found:
     ''' The current line is checked first, so if it is already DATA nothing moves.
     ''' </summary>
     Public Sub goto_DATA_line()
-        Dim h As Short
         Do Until Mid(s_line, 1, s_length) = "DATA"
-            h = get_line()
+            get_line()
         Loop
     End Sub
 
     Public Sub goto_DEFAULT_line()
-        Dim h As Short
         Do Until Mid(s_line, 1, s_length) = "DEFAULT"
-            h = get_line()
+            get_line()
         Loop
     End Sub
 
     Public Sub goto_ADDRESS_line()
-        Dim h As Short
         Do Until Mid(s_line, 1, s_length) = "ADDRESS"
-            h = get_line()
+            get_line()
         Loop
     End Sub
 
     Public Sub goto_APPLICATION_line()
-        Dim h As Short
         Do Until Mid(s_line, 1, s_length) = "APPLICATION"
-            h = get_line()
+            get_line()
         Loop
     End Sub
 
     Public Sub goto_VERSION_line()
-        Dim h As Short
         Do Until Mid(s_line, 1, s_length) = "VERSION"
-            h = get_line()
+            get_line()
         Loop
     End Sub
 
     Public Sub goto_START_line()
-        Dim h As Short
         Do Until Mid(s_line, 1, s_length) = "START"
-            h = get_line()
+            get_line()
         Loop
     End Sub
 
     Public Sub goto_SIZE_line()
-        Dim h As Short
         Do Until Mid(s_line, 1, s_length) = "SIZE"
-            h = get_line()
+            get_line()
         Loop
     End Sub
 
