@@ -54,7 +54,7 @@ Public Class IO_form
     ''' </summary>
     Private Sub update_inputs_monitor()
         TxBuf(0) = SeqNum
-        TxBuf(1) = 73
+        TxBuf(1) = Asc("I")
         Send_BL_Command()
         ' Each channel is two bytes, low byte first: bytes 220 and 5 give 220 + 256*5 = 1500.
         A_in_prog = clamp_prog(RxBuf(2) + (256 * RxBuf(3)))
@@ -89,7 +89,7 @@ Public Class IO_form
 
     Private Sub update_outputs_monitor()
         TxBuf(0) = SeqNum
-        TxBuf(1) = 79
+        TxBuf(1) = Asc("O")
         Send_BL_Command()
         ' Reply order is Ep, A, E, P for the front, then the same four for the rear, in bytes
         ' 2–17.
